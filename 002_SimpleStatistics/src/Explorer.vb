@@ -1,0 +1,227 @@
+Public Class Explorer
+    Public varnames() As String
+    Public varmls() As String
+    Public varlabels() As String
+    Public vartypes() As Integer
+    Public Const TEMPDIR As String = "c:\temp"
+    Public Const VARHINTTEXT As String = "Click on a variable"
+
+
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SelectDataFile.FileOk
+        Dim nvars As Integer
+        Dim i As Integer
+
+        Label1.Text = sender.filename
+        Variables.Items.Clear()
+        p.SPSSP.Submit("SET UNICODE ON.")
+        ' Single quotes are doubled so a path containing an apostrophe stays inside the quoted GET
+        ' FILE literal, e.g. O'Neil.sav becomes O''Neil.sav.
+        p.SPSSP.Submit("GET FILE='" + Replace(sender.filename, "'", "''") + "'.")
+        nvars = p.SPSSP.GetVariableCount()
+        ' ReDim(nvars) gives nvars+1 slots, and only 0 to nvars-1 are filled. Each list item is
+        ' added in the same loop, so a ListBox index is also the index into all four arrays.
+        ReDim varnames(nvars)
+        ReDim varmls(nvars)
+        ReDim varlabels(nvars)
+        ReDim vartypes(nvars)
+        For i = 0 To nvars - 1
+            varnames(i) = p.SPSSP.GetVariableName(i)
+            varmls(i) = p.SPSSP.GetVariableMeasurementLevel(i)
+            varlabels(i) = p.SPSSP.GetVariableLabel(i)
+            ' A blank label falls back to the variable name so no list entry is empty.
+            If varlabels(i) = "" Then
+                varlabels(i) = varnames(i)
+            End If
+            vartypes(i) = p.SPSSP.GetVariableType(i)
+            Variables.Items.Add(varlabels(i))
+        Next
+        varhint.Text = VARHINTTEXT
+        varhint.Visible = True
+        VarlabelValue.Visible = False
+        Varlabel.Visible = False
+        chart.Visible = False
+        ScaleStats.Visible = False
+        catstats.Visible = False
+
+    End Sub
+
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseData.Click
+        SelectDataFile.ShowDialog()
+    End Sub
+
+    Private Sub Form1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave
+        p.SPSSP.StopSPSS()
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        My.Computer.FileSystem.CreateDirectory(TEMPDIR)
+        Main()
+    End Sub
+
+    Private Sub Variables_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Variables.SelectedValueChanged
+        Dim i, vtype As Integer
+        Dim varname, mlevel As String
+
+        i = Variables.SelectedIndex
+        ' SelectedIndex is -1 when nothing is selected, for example after the list is cleared on
+        ' loading a new file.
+        If i < 0 Then
+            Exit Sub
+        End If
+        varname = varnames(i)
+        mlevel = varmls(i)
+        vtype = vartypes(i)
+        varhint.Visible = False
+        Me.Cursor = Cursors.WaitCursor
+        ' Only the "Scale" level takes the numeric path. Every other level is handled as
+        ' categorical.
+        If mlevel = "Scale" Then
+            scalevar(varname)
+        Else
+            catvar(varname, vtype)
+        End If
+        VarlabelValue.Text = varlabels(i)
+        Varlabel.Visible = True
+        VarlabelValue.Visible = True
+        varhint.Visible = True
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Runs EXAMINE for one scale variable and shows its descriptives and histogram.
+    ''' </summary>
+    Sub scalevar(ByVal var As String)
+        Dim icommands() As String
+        Dim jcommands As Array
+
+        Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
+        Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES\nIMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE\nOUTFILE = '" & TEMPDIR & "/scale.xml'."
+        Dim com2 As String = "EXAMINE VARIABLES=" & var &
+        "/PLOT HISTOGRAM\n/STATISTICS DESCRIPTIVES EXTREME(3)."
+        Dim iend As String = "OMSEND."
+        Dim result, valid0, Mean0, Median0, StdDev0 As String
+        Dim urls(), validcs(), means(), medans() As String
+
+        ' The procedure must sit between the two OMS requests and OMSEND, or its tables and chart
+        ' are not captured. The XPath queries only work after OMSEND has closed the workspace.
+        jcommands = {istart, ochart, com2, iend}
+        chart.ImageLocation = Nothing  'needed to close the previously open picture file
+        ' The image is removed before the run so the picture shown later comes from this run.
+        If My.Computer.FileSystem.FileExists(TEMPDIR & "\scale_files\000.jpg") Then
+            My.Computer.FileSystem.DeleteFile(TEMPDIR & "\scale_files\000.jpg")
+        End If
+        p.SPSSP.Submit(jcommands)
+        valid0 = "//pivotTable[@subType='Case Processing Summary']//cell/@text"
+        Mean0 = "//pivotTable[@subType='Descriptives']//category[@text='Mean']//cell/@text"
+        Median0 = "//pivotTable[@subType='Descriptives']//category[@text='Median']//cell/@text"
+        StdDev0 = "//pivotTable[@subType='Descriptives']//category[@text='Std. Deviation']//cell/@text"
+        result = TEMPDIR & "/scale/000.jpg"
+        validcs = p.SPSSP.EvaluateXPath("scaleoutput", "/", valid0)
+        means = p.SPSSP.EvaluateXPath("scaleoutput", "/", Mean0)
+        urls = p.SPSSP.EvaluateXPath("scaleoutput", "/", StdDev0)
+        medans = p.SPSSP.EvaluateXPath("scaleoutput", "/", Median0)
+
+        ' The row is added once, and later calls overwrite row 0.
+        If ScaleStats.Rows.Count = 0 Then
+            ScaleStats.Rows.Add()
+        End If
+
+        ' The first two Case Processing Summary cells fill the valid count and percent columns.
+        ScaleStats.Item(0, 0).Value = validcs(0)
+        ScaleStats.Item(1, 0).Value = validcs(1)
+        ScaleStats.Item(2, 0).Value = means(0)
+        ScaleStats.Item(3, 0).Value = medans(0)
+        ScaleStats.Item(4, 0).Value = urls(0)
+        catstats.Visible = False
+        ScaleStats.Visible = True
+        chart.ImageLocation = TEMPDIR & "\scale_files\000.jpg"
+        Greeting.Visible = False
+        chart.Visible = True
+    End Sub
+
+
+    ''' <summary>
+    ''' Runs FREQUENCIES sorted by descending count and shows the top three values with a bar chart.
+    ''' </summary>
+    Sub catvar(ByVal var As String, ByVal vtype As Integer)
+        Dim counts(), percents() As String
+        Dim freq0, freq02, stats0 As String
+        Dim url_stats() As String
+        Dim jcommands As Array
+        Dim i, jmax As Integer
+        Dim ipct As Double
+        Dim pnum, pden As Double
+        Dim pnumstr, pdenstr, pctstr As String
+
+
+        Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
+        Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES\nIMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE\nOUTFILE = '" & TEMPDIR & "/scale.xml'."
+        Dim cat1 As String = "FREQUENCIES VARIABLES=" & var &
+        "/FORMAT DFREQ/BARCHART FREQ."
+        Dim iend As String = "OMSEND."
+
+        jcommands = {istart, ochart, cat1, iend}
+        chart.ImageLocation = Nothing  'needed to close the previously open picture file
+        If My.Computer.FileSystem.FileExists(TEMPDIR & "\scale_files\000.jpg") Then
+            My.Computer.FileSystem.DeleteFile(TEMPDIR & "\scale_files\000.jpg")
+        End If
+        p.SPSSP.Submit(jcommands)
+        If vtype > 0 Then
+            freq0 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group/group/category/@text"
+        Else
+            freq0 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group/group/category/@text"
+        End If
+        counts = p.SPSSP.EvaluateXPath("scaleoutput", "/", freq0)
+        If vtype > 0 Then
+            freq02 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group//category[@text='Frequency']/cell/@text"
+        Else
+            freq02 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group/group/category//category[@text='Frequency']/cell/@text"
+        End If
+
+        percents = p.SPSSP.EvaluateXPath("scaleoutput", "/", freq02)
+        stats0 = "//pivotTable[@subType='Statistics']//cell/@text"
+        url_stats = p.SPSSP.EvaluateXPath("scaleoutput", "/", stats0)
+
+        ' Two rows are added once. Row 0 holds the value captions and row 1 holds the numbers.
+        If catstats.Rows.Count = 0 Then
+            catstats.Rows.Add(2)
+        End If
+
+
+        catstats.Item(0, 1).Value = url_stats(0)
+        pnumstr = url_stats(0)
+        pnum = CDbl(pnumstr)
+        pdenstr = url_stats(1)
+        pden = CDbl(pdenstr)
+        ' Example: 90 in the first Statistics cell and 10 in the second give 90 / 100 = 0.9, shown
+        ' as "90.00%". CDbl throws if either cell is not numeric.
+        ipct = pnum / (pnum + pden)
+        pctstr = Format(ipct, "Percent")
+        catstats.Item(1, 1).Value = pctstr
+
+        jmax = UBound(percents)
+        ' Three slots are always written, and missing ones are blanked so a previous variable's
+        ' values do not linger.
+        For i = 0 To 2
+            If i <= jmax Then
+                catstats.Item(2 + i, 0).Value = counts(i)
+                catstats.Item(2 + i, 1).Value = percents(i)
+            Else
+                catstats.Item(2 + i, 0).Value = ""
+                catstats.Item(2 + i, 1).Value = ""
+            End If
+        Next
+        ScaleStats.Visible = False
+        catstats.Visible = True
+        chart.ImageLocation = TEMPDIR & "\scale_files\000.jpg"
+        Greeting.Visible = False
+        chart.Visible = True
+        Variables.Focus()
+    End Sub
+
+
+    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
+
+    End Sub
+End Class
