@@ -3,7 +3,7 @@ Public Class Explorer
     Public varmls() As String
     Public varlabels() As String
     Public vartypes() As Integer
-    Public Const TEMPDIR As String = "c:\temp"
+    Public Shared ReadOnly TEMPDIR As String = IO.Path.Combine(IO.Path.GetTempPath(), "SimpleStatistics")
     Public Const VARHINTTEXT As String = "Click on a variable"
 
 
@@ -108,8 +108,8 @@ Public Class Explorer
         jcommands = {istart, ochart, com2, iend}
         chart.ImageLocation = Nothing  'needed to close the previously open picture file
         ' The image is removed before the run so the picture shown later comes from this run.
-        If My.Computer.FileSystem.FileExists(TEMPDIR & "\scale_files\000.jpg") Then
-            My.Computer.FileSystem.DeleteFile(TEMPDIR & "\scale_files\000.jpg")
+        If My.Computer.FileSystem.FileExists(TEMPDIR & "/scale_files/000.jpg") Then
+            My.Computer.FileSystem.DeleteFile(TEMPDIR & "/scale_files/000.jpg")
         End If
         p.SPSSP.Submit(jcommands)
         valid0 = "//pivotTable[@subType='Case Processing Summary']//cell/@text"
@@ -135,7 +135,7 @@ Public Class Explorer
         ScaleStats.Item(4, 0).Value = urls(0)
         catstats.Visible = False
         ScaleStats.Visible = True
-        chart.ImageLocation = TEMPDIR & "\scale_files\000.jpg"
+        chart.ImageLocation = TEMPDIR & "/scale_files/000.jpg"
         Greeting.Visible = False
         chart.Visible = True
     End Sub
@@ -163,8 +163,8 @@ Public Class Explorer
 
         jcommands = {istart, ochart, cat1, iend}
         chart.ImageLocation = Nothing  'needed to close the previously open picture file
-        If My.Computer.FileSystem.FileExists(TEMPDIR & "\scale_files\000.jpg") Then
-            My.Computer.FileSystem.DeleteFile(TEMPDIR & "\scale_files\000.jpg")
+        If My.Computer.FileSystem.FileExists(TEMPDIR & "/scale_files/000.jpg") Then
+            My.Computer.FileSystem.DeleteFile(TEMPDIR & "/scale_files/000.jpg")
         End If
         p.SPSSP.Submit(jcommands)
         If vtype > 0 Then
@@ -214,7 +214,7 @@ Public Class Explorer
         Next
         ScaleStats.Visible = False
         catstats.Visible = True
-        chart.ImageLocation = TEMPDIR & "\scale_files\000.jpg"
+        chart.ImageLocation = TEMPDIR & "/scale_files/000.jpg"
         Greeting.Visible = False
         chart.Visible = True
         Variables.Focus()
