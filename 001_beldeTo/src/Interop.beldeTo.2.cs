@@ -201,4 +201,22 @@ namespace beldeTo
     public delegate void _DSPSSGCtlEvents_DataHasDetachedEventHandler();
     [System.Runtime.InteropServices.ComVisible(false)]
     public delegate void _DSpsspvtEvents_RequestGraphEventHandler([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] global::spsspvt.IPivotData pPivotData);
+    [System.Runtime.InteropServices.ComEventInterface(typeof(global::SPSSGCTLLib._DSPSSGCtlEvents), typeof(_DSPSSGCtlEvents_EventProvider))]
+    [System.Runtime.InteropServices.ComVisible(false)]
+    public interface _DSPSSGCtlEvents_Event
+    {
+        void add_InitializationDone(_DSPSSGCtlEvents_InitializationDoneEventHandler eventDelegate);
+        void remove_InitializationDone(_DSPSSGCtlEvents_InitializationDoneEventHandler eventDelegate);
+        void add_DataHasDetached(_DSPSSGCtlEvents_DataHasDetachedEventHandler eventDelegate);
+        void remove_DataHasDetached(_DSPSSGCtlEvents_DataHasDetachedEventHandler eventDelegate);
+        void add_NewSize(_DSPSSGCtlEvents_NewSizeEventHandler eventDelegate);
+        void remove_NewSize(_DSPSSGCtlEvents_NewSizeEventHandler eventDelegate);
+    }
+    [System.Runtime.InteropServices.ComEventInterface(typeof(global::spsspvt._DSpsspvtEvents), typeof(_DSpsspvtEvents_EventProvider))]
+    [System.Runtime.InteropServices.ComVisible(false)]
+    public interface _DSpsspvtEvents_Event
+    {
+        void add_RequestGraph(_DSpsspvtEvents_RequestGraphEventHandler eventDelegate);
+        void remove_RequestGraph(_DSpsspvtEvents_RequestGraphEventHandler eventDelegate);
+    }
 }

@@ -9,7 +9,7 @@ namespace beldeTo
 	[global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
 	[global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("spsspvt._DSpsspvtEvents, Interop.spsspvt, Version=7.4.0.0, Culture=neutral, PublicKeyToken=null\0\0")]
-	public class PivotTable16Class : global::spsspvt.ISpssPivotTable, global::beldeTo.PivotTable16, global::spsspvt._DSpsspvtEvents_Event
+	public class PivotTable16Class : global::spsspvt.ISpssPivotTable, global::beldeTo.PivotTable16, global::beldeTo._DSpsspvtEvents_Event
 	{
 		[global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		[global::System.Runtime.InteropServices.DispIdAttribute(1)]
@@ -377,6 +377,12 @@ namespace beldeTo
 		[global::System.Runtime.CompilerServices.SpecialNameAttribute()]
 		[global::System.Runtime.InteropServices.DispIdAttribute(67)]
 		public virtual extern int get_HelpID();
+		
+		[global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		public virtual extern void add_RequestGraph([global::System.Runtime.InteropServices.InAttribute()] global::beldeTo._DSpsspvtEvents_RequestGraphEventHandler eventDelegate);
+		
+		[global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		public virtual extern void remove_RequestGraph([global::System.Runtime.InteropServices.InAttribute()] global::beldeTo._DSpsspvtEvents_RequestGraphEventHandler eventDelegate);
 	}
 
 	[global::System.Runtime.InteropServices.ComImportAttribute()]
@@ -418,7 +424,7 @@ namespace beldeTo
 	[global::System.Runtime.InteropServices.GuidAttribute("40F42DFB-66A0-496E-9412-26C3A1AD44ED")]
 	[global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
 	[global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
-	public class SpssScriptContext16Class : global::spsswin.ISpssScriptContext, global::beldeTo.SpssScriptContext16
+	public class SpssScriptContext16Class : global::beldeTo.ISpssScriptContext, global::beldeTo.SpssScriptContext16
 	{
 		[global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		[global::System.Runtime.InteropServices.DispIdAttribute(1)]

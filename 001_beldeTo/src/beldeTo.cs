@@ -180,6 +180,24 @@ namespace beldeTo {
 
 		[MethodImpl(MethodImplOptions.InternalCall), DispId(58), TypeLibFunc(TypeLibFuncFlags.FHidden)]
 		public virtual extern void SetActiveDataset([In] int originator, [In] int sequence);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void add_InitializationDone([In] _DSPSSGCtlEvents_InitializationDoneEventHandler eventDelegate);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void remove_InitializationDone([In] _DSPSSGCtlEvents_InitializationDoneEventHandler eventDelegate);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void add_DataHasDetached([In] _DSPSSGCtlEvents_DataHasDetachedEventHandler eventDelegate);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void remove_DataHasDetached([In] _DSPSSGCtlEvents_DataHasDetachedEventHandler eventDelegate);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void add_NewSize([In] _DSPSSGCtlEvents_NewSizeEventHandler eventDelegate);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		public virtual extern void remove_NewSize([In] _DSPSSGCtlEvents_NewSizeEventHandler eventDelegate);
 	}
 	#endregion
 
@@ -195,5 +213,17 @@ namespace beldeTo {
 		[DispId(3)]
 		int GetOutputItemIndex();
 	}
+	#endregion
+
+	#region class interfaces
+	public interface Application16 : spsswin.ISpssApp { }
+	public interface PivotTable16 : spsspvt.ISpssPivotTable { }
+	public interface RtfDoc16 : spssrtf.IXSpssrtf { }
+	public interface SpssScriptContext16 : ISpssScriptContext { }
+	public interface FensaraServer16 : spsswin.IFensaraServer { }
+	public interface FensaraServers16 : spsswin.IFensaraServers { }
+	public interface TreeModelControl16 : TreeModelLib.ITreeModel { }
+	public interface VisChartControl16 : VISCHARTLib.IVisChartControl { }
+	public interface ISpssIGraph16 : SPSSGCTLLib.ISPSSGraphCtrl { }
 	#endregion
 }
