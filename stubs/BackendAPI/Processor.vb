@@ -59,13 +59,13 @@ Namespace SPSS.BackendAPI.Controller
             ElseIf omsDoc IsNot Nothing Then
                 Dim tables = Run(command)
                 For Each table In tables
-                    omsDoc.DocumentElement.AppendChild(PivotTable(table.Key, table.Value))
+                    Dim element As XmlElement = omsDoc.DocumentElement.AppendChild(PivotTable(table.Key, table.Value))
+                    ' pspp gives a string variable no Statistics table: its N comes from the frequency table.
+                    If element.GetAttribute("subType") = "Frequencies" AndAlso Not tables.Exists(Function(t) t.Key = "Statistics") Then
+                        Dim count = Function(group As String) element.CreateNavigator().Evaluate("sum(group[@text='" & group & "']//category[@text='Frequency']/cell/@text)").ToString()
+                        omsDoc.DocumentElement.AppendChild(PivotTable("Statistics", New List(Of String()) From {({"", "", "Value"}), ({"N", "Valid", count("Valid")}), ({"", "Missing", count("Missing")})}))
+                    End If
                 Next
-                ' pspp gives a string variable no Statistics table: its N comes from the frequency table.
-                If Not tables.Exists(Function(t) t.Key = "Statistics") AndAlso omsDoc.SelectSingleNode("//pivotTable[@subType='Frequencies']") IsNot Nothing Then
-                    Dim count = Function(group As String) omsDoc.CreateNavigator().Evaluate("sum(//pivotTable[@subType='Frequencies']/group[@text='" & group & "']//category[@text='Frequency']/cell/@text)").ToString()
-                    omsDoc.DocumentElement.AppendChild(PivotTable("Statistics", New List(Of String()) From {({"", "", "Value"}), ({"N", "Valid", count("Valid")}), ({"", "Missing", count("Missing")})}))
-                End If
             Else
                 Run(command)
             End If
@@ -99,8 +99,8 @@ Namespace SPSS.BackendAPI.Controller
                 Dim chart As Integer = 1
                 Do While chartDir IsNot Nothing AndAlso File.Exists(Path.Combine(dir, "out-" & chart & ".png"))
                     Directory.CreateDirectory(chartDir)
-                    Using image As Image = Image.FromFile(Path.Combine(dir, "out-" & chart & ".png"))
-                        image.Save(Path.Combine(chartDir, chartCount.ToString("000") & ".jpg"), Imaging.ImageFormat.Jpeg)
+                    Using picture As Image = Image.FromFile(Path.Combine(dir, "out-" & chart & ".png"))
+                        picture.Save(Path.Combine(chartDir, chartCount.ToString("000") & ".jpg"), Imaging.ImageFormat.Jpeg)
                     End Using
                     chart += 1
                     chartCount += 1
