@@ -46,9 +46,9 @@ Public Class ExplorerTests
 
     ''' <summary>Shows the form, whose Load starts the engine, and opens the sample as the
     ''' file dialog's OK does.</summary>
-    Private Shared Sub Open(ByVal form As Explorer)
+    Private Shared Sub Open(ByVal form As Explorer, Optional ByVal file As String = Nothing)
         form.Show()
-        form.SelectDataFile.FileName = Sample
+        form.SelectDataFile.FileName = If(file, Sample)
         GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.SelectDataFile, {New CancelEventArgs()})
     End Sub
 
@@ -71,6 +71,11 @@ Public Class ExplorerTests
     Public Sub ChoosingAFileListsLabelsOrNames()
         WithForm(Sub(form)
                      Open(form)
+                     form.Variables.SelectedIndex = 2
+                     ' A path with an apostrophe; reloading clears the selection on the way.
+                     Dim quoted As String = Path.Combine(Path.GetDirectoryName(Sample), "O'Neil.sav")
+                     File.Copy(Sample, quoted, True)
+                     Open(form, quoted)
                      Assert.Equal({"Test score", "city", "pet"}, form.Variables.Items.Cast(Of String)())
                      Assert.Equal("Click on a variable", form.varhint.Text)
                  End Sub)
