@@ -57,6 +57,7 @@ Partial Class Explorer
         '
         'ChooseData
         '
+        Me.ChooseData.AutoSize = True
         Me.ChooseData.Location = New System.Drawing.Point(28, 24)
         Me.ChooseData.Name = "ChooseData"
         Me.ChooseData.Size = New System.Drawing.Size(139, 23)

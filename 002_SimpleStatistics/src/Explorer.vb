@@ -133,6 +133,7 @@ Public Class Explorer
         ScaleStats.Item(2, 0).Value = means(0)
         ScaleStats.Item(3, 0).Value = medans(0)
         ScaleStats.Item(4, 0).Value = urls(0)
+        ScaleStats.AutoResizeColumns()
         catstats.Visible = False
         ScaleStats.Visible = True
         chart.ImageLocation = TEMPDIR & "/scale_files/000.jpg"
