@@ -50,7 +50,7 @@ Public Class Explorer
         SelectDataFile.ShowDialog()
     End Sub
 
-    Private Sub Form1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave
+    Private Sub Form1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosed
         p.SPSSP.StopSPSS()
     End Sub
 
@@ -96,9 +96,9 @@ Public Class Explorer
         Dim jcommands As Array
 
         Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
-        Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES\nIMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE\nOUTFILE = '" & TEMPDIR & "/scale.xml'."
+        Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES" & vbLf & "IMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE" & vbLf & "OUTFILE = '" & TEMPDIR & "/scale.xml'."
         Dim com2 As String = "EXAMINE VARIABLES=" & var &
-        "/PLOT HISTOGRAM\n/STATISTICS DESCRIPTIVES EXTREME(3)."
+        "/PLOT HISTOGRAM" & vbLf & "/STATISTICS DESCRIPTIVES EXTREME(3)."
         Dim iend As String = "OMSEND."
         Dim result, valid0, Mean0, Median0, StdDev0 As String
         Dim urls(), validcs(), means(), medans() As String
@@ -157,7 +157,7 @@ Public Class Explorer
 
 
         Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
-        Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES\nIMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE\nOUTFILE = '" & TEMPDIR & "/scale.xml'."
+        Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES" & vbLf & "IMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE" & vbLf & "OUTFILE = '" & TEMPDIR & "/scale.xml'."
         Dim cat1 As String = "FREQUENCIES VARIABLES=" & var &
         "/FORMAT DFREQ/BARCHART FREQ."
         Dim iend As String = "OMSEND."

@@ -8,6 +8,7 @@ Public Class PASW_Statistics_
     ' Without the 18.0 key, Processor() uses the default install location.
     If Not (spssReg Is Nothing) Then
       Dim spssDir As String = spssReg.GetValue("").ToString()
+      spssReg.Close()
       Processor = New Processor(spssDir)
     Else
       Processor = New Processor()
@@ -23,6 +24,7 @@ Public Class SPSSPlugInClass1
     Dim spssReg As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\SPSS\SPSS-NET 16.0\SPSS")
     If Not (spssReg Is Nothing) Then
       Dim spssDir As String = spssReg.GetValue("").ToString()
+      spssReg.Close()
       ' Kept in SPSSP for callers; this class never stops it.
       Me.SPSSP = New Processor(spssDir)
     Else

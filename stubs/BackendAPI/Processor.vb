@@ -27,9 +27,8 @@ Namespace SPSS.BackendAPI.Controller
             Next
         End Sub
 
-        ''' <summary>Runs one command; the two characters \n in it count as a line break.</summary>
         Public Sub Submit(ByVal command As String)
-            command = command.Replace("\n", vbLf).Trim()
+            command = command.Trim()
             Dim keyword As String = command.ToUpperInvariant()
             If keyword.StartsWith("GET FILE") Then
                 getFile = command
