@@ -92,7 +92,6 @@ Public Class Explorer
     ''' Runs EXAMINE for one scale variable and shows its descriptives and histogram.
     ''' </summary>
     Sub scalevar(ByVal var As String)
-        Dim icommands() As String
         Dim jcommands As Array
 
         Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
@@ -100,7 +99,7 @@ Public Class Explorer
         Dim com2 As String = "EXAMINE VARIABLES=" & var &
         "/PLOT HISTOGRAM" & vbLf & "/STATISTICS DESCRIPTIVES EXTREME(3)."
         Dim iend As String = "OMSEND."
-        Dim result, valid0, Mean0, Median0, StdDev0 As String
+        Dim valid0, Mean0, Median0, StdDev0 As String
         Dim urls(), validcs(), means(), medans() As String
 
         ' The procedure must sit between the two OMS requests and OMSEND, or its tables and chart
@@ -116,7 +115,6 @@ Public Class Explorer
         Mean0 = "//pivotTable[@subType='Descriptives']//category[@text='Mean']//cell/@text"
         Median0 = "//pivotTable[@subType='Descriptives']//category[@text='Median']//cell/@text"
         StdDev0 = "//pivotTable[@subType='Descriptives']//category[@text='Std. Deviation']//cell/@text"
-        result = TEMPDIR & "/scale/000.jpg"
         validcs = p.SPSSP.EvaluateXPath("scaleoutput", "/", valid0)
         means = p.SPSSP.EvaluateXPath("scaleoutput", "/", Mean0)
         urls = p.SPSSP.EvaluateXPath("scaleoutput", "/", StdDev0)
@@ -153,7 +151,6 @@ Public Class Explorer
         Dim i, jmax As Integer
         Dim ipct As Double
         Dim pnum, pden As Double
-        Dim pnumstr, pdenstr, pctstr As String
 
 
         Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
@@ -191,15 +188,12 @@ Public Class Explorer
 
 
         catstats.Item(0, 1).Value = url_stats(0)
-        pnumstr = url_stats(0)
-        pnum = CDbl(pnumstr)
-        pdenstr = url_stats(1)
-        pden = CDbl(pdenstr)
+        pnum = CDbl(url_stats(0))
+        pden = CDbl(url_stats(1))
         ' Example: 90 in the first Statistics cell and 10 in the second give 90 / 100 = 0.9, shown
         ' as "90.00%". CDbl throws if either cell is not numeric.
         ipct = pnum / (pnum + pden)
-        pctstr = Format(ipct, "Percent")
-        catstats.Item(1, 1).Value = pctstr
+        catstats.Item(1, 1).Value = Format(ipct, "Percent")
 
         jmax = UBound(percents)
         ' Three slots are always written, and missing ones are blanked so a previous variable's
