@@ -92,33 +92,33 @@ Public Class Explorer
     ''' Runs EXAMINE for one scale variable and shows its descriptives and histogram.
     ''' </summary>
     Sub scalevar(ByVal var As String)
-        Dim jcommands As Array
+        Dim commands As Array
 
         Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
         Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES" & vbLf & "IMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE" & vbLf & "OUTFILE = '" & TEMPDIR & "/scale.xml'."
-        Dim com2 As String = "EXAMINE VARIABLES=" & var &
+        Dim examine As String = "EXAMINE VARIABLES=" & var &
         "/PLOT HISTOGRAM" & vbLf & "/STATISTICS DESCRIPTIVES EXTREME(3)."
         Dim iend As String = "OMSEND."
         Dim valid0, Mean0, Median0, StdDev0 As String
-        Dim urls(), validcs(), means(), medans() As String
+        Dim stddevs(), validcs(), means(), medians() As String
 
         ' The procedure must sit between the two OMS requests and OMSEND, or its tables and chart
         ' are not captured. The XPath queries only work after OMSEND has closed the workspace.
-        jcommands = {istart, ochart, com2, iend}
+        commands = {istart, ochart, examine, iend}
         chart.ImageLocation = Nothing  'needed to close the previously open picture file
         ' The image is removed before the run so the picture shown later comes from this run.
         If My.Computer.FileSystem.FileExists(TEMPDIR & "/scale_files/000.jpg") Then
             My.Computer.FileSystem.DeleteFile(TEMPDIR & "/scale_files/000.jpg")
         End If
-        p.SPSSP.Submit(jcommands)
+        p.SPSSP.Submit(commands)
         valid0 = "//pivotTable[@subType='Case Processing Summary']//cell/@text"
         Mean0 = "//pivotTable[@subType='Descriptives']//category[@text='Mean']//cell/@text"
         Median0 = "//pivotTable[@subType='Descriptives']//category[@text='Median']//cell/@text"
         StdDev0 = "//pivotTable[@subType='Descriptives']//category[@text='Std. Deviation']//cell/@text"
         validcs = p.SPSSP.EvaluateXPath("scaleoutput", "/", valid0)
         means = p.SPSSP.EvaluateXPath("scaleoutput", "/", Mean0)
-        urls = p.SPSSP.EvaluateXPath("scaleoutput", "/", StdDev0)
-        medans = p.SPSSP.EvaluateXPath("scaleoutput", "/", Median0)
+        stddevs = p.SPSSP.EvaluateXPath("scaleoutput", "/", StdDev0)
+        medians = p.SPSSP.EvaluateXPath("scaleoutput", "/", Median0)
 
         ' The row is added once, and later calls overwrite row 0.
         If ScaleStats.Rows.Count = 0 Then
@@ -129,8 +129,8 @@ Public Class Explorer
         ScaleStats.Item(0, 0).Value = validcs(0)
         ScaleStats.Item(1, 0).Value = validcs(1)
         ScaleStats.Item(2, 0).Value = means(0)
-        ScaleStats.Item(3, 0).Value = medans(0)
-        ScaleStats.Item(4, 0).Value = urls(0)
+        ScaleStats.Item(3, 0).Value = medians(0)
+        ScaleStats.Item(4, 0).Value = stddevs(0)
         ScaleStats.AutoResizeColumns()
         catstats.Visible = False
         ScaleStats.Visible = True
@@ -144,42 +144,42 @@ Public Class Explorer
     ''' Runs FREQUENCIES sorted by descending count and shows the top three values with a bar chart.
     ''' </summary>
     Sub catvar(ByVal var As String, ByVal vtype As Integer)
-        Dim counts(), percents() As String
+        Dim values(), counts() As String
         Dim freq0, freq02, stats0 As String
-        Dim url_stats() As String
-        Dim jcommands As Array
+        Dim stats() As String
+        Dim commands As Array
         Dim i, jmax As Integer
         Dim ipct As Double
-        Dim pnum, pden As Double
+        Dim nvalid, nmissing As Double
 
 
         Dim istart As String = "OMS SELECT TABLES/DESTINATION FORMAT=OXML XMLWORKSPACE='scaleoutput'."
         Dim ochart As String = "OMS SELECT CHARTS /DESTINATION FORMAT=OXML IMAGES=YES" & vbLf & "IMAGEFORMAT=JPG CHARTSIZE=75 CHARTFORMAT=IMAGE" & vbLf & "OUTFILE = '" & TEMPDIR & "/scale.xml'."
-        Dim cat1 As String = "FREQUENCIES VARIABLES=" & var &
+        Dim frequencies As String = "FREQUENCIES VARIABLES=" & var &
         "/FORMAT DFREQ/BARCHART FREQ."
         Dim iend As String = "OMSEND."
 
-        jcommands = {istart, ochart, cat1, iend}
+        commands = {istart, ochart, frequencies, iend}
         chart.ImageLocation = Nothing  'needed to close the previously open picture file
         If My.Computer.FileSystem.FileExists(TEMPDIR & "/scale_files/000.jpg") Then
             My.Computer.FileSystem.DeleteFile(TEMPDIR & "/scale_files/000.jpg")
         End If
-        p.SPSSP.Submit(jcommands)
+        p.SPSSP.Submit(commands)
         If vtype > 0 Then
             freq0 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group/group/category/@text"
         Else
             freq0 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group/group/category/@text"
         End If
-        counts = p.SPSSP.EvaluateXPath("scaleoutput", "/", freq0)
+        values = p.SPSSP.EvaluateXPath("scaleoutput", "/", freq0)
         If vtype > 0 Then
             freq02 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group//category[@text='Frequency']/cell/@text"
         Else
             freq02 = "//pivotTable[@subType='Frequencies']//group[@text='Valid']/group/group/category//category[@text='Frequency']/cell/@text"
         End If
 
-        percents = p.SPSSP.EvaluateXPath("scaleoutput", "/", freq02)
+        counts = p.SPSSP.EvaluateXPath("scaleoutput", "/", freq02)
         stats0 = "//pivotTable[@subType='Statistics']//cell/@text"
-        url_stats = p.SPSSP.EvaluateXPath("scaleoutput", "/", stats0)
+        stats = p.SPSSP.EvaluateXPath("scaleoutput", "/", stats0)
 
         ' Two rows are added once. Row 0 holds the value captions and row 1 holds the numbers.
         If catstats.Rows.Count = 0 Then
@@ -187,21 +187,21 @@ Public Class Explorer
         End If
 
 
-        catstats.Item(0, 1).Value = url_stats(0)
-        pnum = CDbl(url_stats(0))
-        pden = CDbl(url_stats(1))
+        catstats.Item(0, 1).Value = stats(0)
+        nvalid = CDbl(stats(0))
+        nmissing = CDbl(stats(1))
         ' Example: 90 in the first Statistics cell and 10 in the second give 90 / 100 = 0.9, shown
         ' as "90.00%". CDbl throws if either cell is not numeric.
-        ipct = pnum / (pnum + pden)
+        ipct = nvalid / (nvalid + nmissing)
         catstats.Item(1, 1).Value = Format(ipct, "Percent")
 
-        jmax = UBound(percents)
+        jmax = UBound(counts)
         ' Three slots are always written, and missing ones are blanked so a previous variable's
         ' values do not linger.
         For i = 0 To 2
             If i <= jmax Then
-                catstats.Item(2 + i, 0).Value = counts(i)
-                catstats.Item(2 + i, 1).Value = percents(i)
+                catstats.Item(2 + i, 0).Value = values(i)
+                catstats.Item(2 + i, 1).Value = counts(i)
             Else
                 catstats.Item(2 + i, 0).Value = ""
                 catstats.Item(2 + i, 1).Value = ""
