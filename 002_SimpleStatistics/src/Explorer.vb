@@ -7,7 +7,7 @@ Public Class Explorer
     Public Const VARHINTTEXT As String = "Click on a variable"
 
 
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SelectDataFile.FileOk
+    Private Sub SelectDataFile_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SelectDataFile.FileOk
         Dim nvars As Integer
         Dim i As Integer
 
@@ -46,15 +46,15 @@ Public Class Explorer
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseData.Click
+    Private Sub ChooseData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseData.Click
         SelectDataFile.ShowDialog()
     End Sub
 
-    Private Sub Form1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosed
+    Private Sub Explorer_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosed
         p.SPSSP.StopSPSS()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Explorer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         My.Computer.FileSystem.CreateDirectory(TEMPDIR)
         Main()
     End Sub
