@@ -3,7 +3,7 @@ namespace beldeTo
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.Guid("E46D782E-C9A8-4A79-83BC-5CECFD2B9BE3")]
-    [System.Runtime.InteropServices.TypeLibType((System.Int16)2)]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     public class FensaraServer16Class : global::spsswin.IFensaraServer, FensaraServer16
     {
         [System.Runtime.InteropServices.DispId(1)]
@@ -21,7 +21,7 @@ namespace beldeTo
         public virtual extern void Disconnect();
     }
     [System.Runtime.InteropServices.ComImport]
-    [System.Runtime.InteropServices.TypeLibType((System.Int16)2)]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.Guid("7500DD0A-8D97-4B36-829C-06D687112BCF")]
     public class FensaraServers16Class : global::spsswin.IFensaraServers, FensaraServers16
@@ -44,7 +44,7 @@ namespace beldeTo
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.Guid("2F66B1C0-7B3B-4072-8DD8-8439411CBB97")]
-    [System.Runtime.InteropServices.TypeLibType((System.Int16)2)]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     public class TreeModelControl16Class : global::TreeModelLib.ITreeModel, TreeModelControl16
     {
         [System.Runtime.InteropServices.DispId(1)]
@@ -67,45 +67,45 @@ namespace beldeTo
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void GetHeight([System.Runtime.InteropServices.Out] out int nHeight);
         [System.Runtime.InteropServices.DispId(7)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void SetPMML_Display_Data(
           [System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string displayXml);
         [System.Runtime.InteropServices.DispId(8)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string GetPMML_Display_Data();
         [System.Runtime.InteropServices.DispId(9)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         public virtual extern void SetPMML_UTF8([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string xml);
         [System.Runtime.InteropServices.DispId(10)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string GetPMML_UTF8();
         [System.Runtime.InteropServices.DispId(11)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         public virtual extern void SetPMML_UTF8_Compressed([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string xml);
         [System.Runtime.InteropServices.DispId(12)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string GetPMML_UTF8_Compressed();
         [System.Runtime.InteropServices.DispId(13)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [return: System.Runtime.InteropServices.ComAliasName("TreeModelLib.wireHBITMAP")]
         public virtual extern System.IntPtr GetBitmapImage();
         [System.Runtime.InteropServices.DispId(14)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         public virtual extern void SetTreeType([System.Runtime.InteropServices.In] int nType);
     }
     [System.Runtime.InteropServices.ComImport]
-    [System.Runtime.InteropServices.TypeLibType((System.Int16)2)]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.Guid("06A99F99-A318-4F1B-A2AF-0E31B5F7B7CE")]
     public class VisChartControl16Class : global::VISCHARTLib.IVisChartControl, VisChartControl16, global::VISCHARTLib.IFensaraChart
@@ -140,38 +140,38 @@ namespace beldeTo
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string GetXML_UTF8();
         [System.Runtime.InteropServices.DispId(10)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.ComAliasName("VISCHARTLib.wireHBITMAP")]
         public virtual extern System.IntPtr GetBitmapImage();
         [System.Runtime.InteropServices.DispId(11)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void SetDataSrcState([System.Runtime.InteropServices.In] int bState);
         [System.Runtime.InteropServices.DispId(13)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void SetXML_UTF8_Compressed([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string xml);
         [System.Runtime.InteropServices.DispId(14)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string GetXML_UTF8_Compressed();
         [System.Runtime.InteropServices.DispId(15)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void SetData_UTF8_Compressed([System.Runtime.InteropServices.In, System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string data);
         [System.Runtime.InteropServices.DispId(16)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string GetData_UTF8_Compressed();
         [System.Runtime.InteropServices.DispId(17)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern void SetDataStream([System.Runtime.InteropServices.In] ref byte pStream, [System.Runtime.InteropServices.In] uint streamLen);
         [System.Runtime.InteropServices.DispId(18)]
-        [System.Runtime.InteropServices.TypeLibFunc((System.Int16)1)]
+        [System.Runtime.InteropServices.TypeLibFunc(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         public virtual extern uint GetDataStreamPtr([System.Runtime.InteropServices.Out] System.IntPtr ppStream);
         [System.Runtime.InteropServices.DispId(19)]

@@ -16,7 +16,7 @@ namespace beldeTo
 			IConnectionPoint pConnectionPoint = null;
 			Guid tmp_guid = new Guid(new byte[] { 0x66, 0xc0, 0xbd, 0x45, 0x9c, 0xc3, 0xcf, 0x11, 0xbf, 0x2b, 0x00, 0x20, 0xaf, 0xf9, 0xdf, 0x1b });
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out pConnectionPoint);
-			m_ConnectionPoint = (IConnectionPoint)pConnectionPoint;
+			m_ConnectionPoint = pConnectionPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 		public void add_InitializationDone(_DSPSSGCtlEvents_InitializationDoneEventHandler eventDelegate)

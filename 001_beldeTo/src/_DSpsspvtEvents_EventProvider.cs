@@ -16,7 +16,7 @@ namespace beldeTo
 			IConnectionPoint pConnectionPoint = null;
 			Guid tmp_guid = new Guid(new byte[] { 0xe2, 0x16, 0x59, 0x57, 0x68, 0xd0, 0xcf, 0x11, 0x99, 0xce, 0x00, 0x20, 0xaf, 0xf9, 0xde, 0xd2 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out pConnectionPoint);
-			m_ConnectionPoint = (IConnectionPoint)pConnectionPoint;
+			m_ConnectionPoint = pConnectionPoint;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 		public void add_RequestGraph(_DSpsspvtEvents_RequestGraphEventHandler eventDelegate)
